@@ -48,7 +48,6 @@ Public Class TitulosMovimientoDataSetTests
         Return CType(formatter.Deserialize(stream), T)
     End Function
 
-    ' J1
     <Fact>
     Public Sub CreatesTheTypedTableWithItsColumns()
         Dim ds As New TitulosMovimientoDataSet()
@@ -70,7 +69,6 @@ Public Class TitulosMovimientoDataSetTests
         Assert.Equal({"TituloId", "CntMinPr"}, t.Columns.Cast(Of DataColumn)().Where(Function(c) Not c.AllowDBNull AndAlso c IsNot t.IdColumn).Select(Function(c) c.ColumnName))
     End Sub
 
-    ' J2
     <Fact>
     Public Sub RecordsMovementsBothWaysWithTheNextId()
         Dim t = New TitulosMovimientoDataSet().TitulosMovimiento
@@ -92,7 +90,6 @@ Public Class TitulosMovimientoDataSetTests
         Assert.Equal(0, t.Count)
     End Sub
 
-    ' J3
     <Fact>
     Public Sub FindsAndReadsMovementsTyped()
         Dim t = New TitulosMovimientoDataSet().TitulosMovimiento
@@ -116,7 +113,6 @@ Public Class TitulosMovimientoDataSetTests
         Assert.Contains("'PC'", Assert.Throws(Of StrongTypingException)(Function() row.PC).Message)
     End Sub
 
-    ' J4
     <Fact>
     Public Sub ChangesAndRemovesAMovement()
         Dim t = New TitulosMovimientoDataSet().TitulosMovimiento
@@ -132,7 +128,6 @@ Public Class TitulosMovimientoDataSetTests
         Assert.Null(t.FindById(-1))
     End Sub
 
-    ' J5
     <Fact>
     Public Sub RaisesTypedRowEventsWithTheAction()
         Dim t = New TitulosMovimientoDataSet().TitulosMovimiento
@@ -155,7 +150,6 @@ Public Class TitulosMovimientoDataSetTests
         Assert.Equal({"Changing Add", "Changed Add", "Changing Change", "Changed Change", "Deleting Delete", "Deleted Delete"}, seen)
     End Sub
 
-    ' J6
     <Fact>
     Public Sub CopiesTheDataSetAndTheTableTyped()
         Dim ds = DataSetWithMovimientos()
@@ -172,7 +166,6 @@ Public Class TitulosMovimientoDataSetTests
         AssertMovimientos(Assert.IsType(Of TitulosMovimientoDataSet.TitulosMovimientoDataTable)(ds.TitulosMovimiento.Copy()))
     End Sub
 
-    ' J7
     <Fact>
     Public Sub SavesAndLoadsXml()
         Dim stream As New MemoryStream()
@@ -199,7 +192,6 @@ Public Class TitulosMovimientoDataSetTests
         AssertMovimientos(XmlRoundTrip(table))
     End Sub
 
-    ' J8
     <Fact>
     Public Sub AddsTheDataSetSchemaToASchemaSetOnce()
         Dim xs As New XmlSchemaSet()
@@ -229,7 +221,6 @@ Public Class TitulosMovimientoDataSetTests
         Assert.Equal(1, schemas.GetSchemas(DataSetNamespace).Count)
     End Sub
 
-    ' J9
     <Theory>
     <InlineData(SchemaSerializationMode.IncludeSchema)>
     <InlineData(SchemaSerializationMode.ExcludeSchema)>
